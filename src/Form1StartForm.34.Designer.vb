@@ -1,0 +1,80 @@
+Partial Class Form1StartForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl10 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage53 As System.Windows.Forms.TabPage
+    Friend WithEvents Label734 As System.Windows.Forms.Label
+Friend WithEvents GroupBox95 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label735 As System.Windows.Forms.Label
+    Friend WithEvents TextBox670 As System.Windows.Forms.TextBox
+    Friend WithEvents Label737 As System.Windows.Forms.Label
+    Friend WithEvents Label738 As System.Windows.Forms.Label
+    Friend WithEvents Button101 As System.Windows.Forms.Button
+    Friend WithEvents Label740 As System.Windows.Forms.Label
+    Friend WithEvents Button102 As System.Windows.Forms.Button
+    Friend WithEvents TextBox674 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox675 As System.Windows.Forms.TextBox
+    Friend WithEvents Label741 As System.Windows.Forms.Label
+Friend WithEvents GroupBox96 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label742 As System.Windows.Forms.Label
+    Friend WithEvents Label743 As System.Windows.Forms.Label
+    Friend WithEvents Label744 As System.Windows.Forms.Label
+    Friend WithEvents Label745 As System.Windows.Forms.Label
+    Friend WithEvents Label746 As System.Windows.Forms.Label
+    Friend WithEvents Label747 As System.Windows.Forms.Label
+    Friend WithEvents TextBox676 As System.Windows.Forms.TextBox
+    Friend WithEvents Label748 As System.Windows.Forms.Label
+    Friend WithEvents Label749 As System.Windows.Forms.Label
+    Friend WithEvents Label750 As System.Windows.Forms.Label
+    Friend WithEvents TrackBar17 As System.Windows.Forms.TrackBar
+Friend WithEvents GroupBox97 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label751 As System.Windows.Forms.Label
+    Friend WithEvents Label754 As System.Windows.Forms.Label
+    Friend WithEvents Label756 As System.Windows.Forms.Label
+    Friend WithEvents TextBox677 As System.Windows.Forms.TextBox
+    Friend WithEvents Label758 As System.Windows.Forms.Label
+    Friend WithEvents Label760 As System.Windows.Forms.Label
+    Friend WithEvents Label761 As System.Windows.Forms.Label
+    Friend WithEvents Label762 As System.Windows.Forms.Label
+    Friend WithEvents TrackBar18 As System.Windows.Forms.TrackBar
+Friend WithEvents GroupBox98 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label763 As System.Windows.Forms.Label
+    Friend WithEvents Label764 As System.Windows.Forms.Label
+    Friend WithEvents TextBox678 As System.Windows.Forms.TextBox
+    Friend WithEvents Label765 As System.Windows.Forms.Label
+    Friend WithEvents Label766 As System.Windows.Forms.Label
+    Friend WithEvents Label767 As System.Windows.Forms.Label
+    Friend WithEvents Label768 As System.Windows.Forms.Label
+    Friend WithEvents TrackBar19 As System.Windows.Forms.TrackBar
+Friend WithEvents GroupBox99 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label769 As System.Windows.Forms.Label
+    Friend WithEvents Label770 As System.Windows.Forms.Label
+    Friend WithEvents Label771 As System.Windows.Forms.Label
+    Friend WithEvents Label772 As System.Windows.Forms.Label
+    Friend WithEvents Label773 As System.Windows.Forms.Label
+    Friend WithEvents Label774 As System.Windows.Forms.Label
+    Friend WithEvents Label775 As System.Windows.Forms.Label
+    Friend WithEvents Label776 As System.Windows.Forms.Label
+    Friend WithEvents TrackBar20 As System.Windows.Forms.TrackBar
+    Friend WithEvents TextBox679 As System.Windows.Forms.TextBox
+    Friend WithEvents Label778 As System.Windows.Forms.Label
+    Friend WithEvents TabPage54 As System.Windows.Forms.TabPage
+    Friend WithEvents PictureBox122 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox121 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox120 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label779 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox118 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox126 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox125 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox124 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox123 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label782 As System.Windows.Forms.Label
+    Friend WithEvents Label781 As System.Windows.Forms.Label
+    Friend WithEvents Label780 As System.Windows.Forms.Label
+    Friend WithEvents Label783 As System.Windows.Forms.Label
+    Friend WithEvents Label784 As System.Windows.Forms.Label
+    Friend WithEvents Label785 As System.Windows.Forms.Label
+    Friend WithEvents Label788 As System.Windows.Forms.Label
+    Friend WithEvents Label789 As System.Windows.Forms.Label
+    Friend WithEvents Label791 As System.Windows.Forms.Label
+End Class

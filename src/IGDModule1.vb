@@ -1,0 +1,5 @@
+Module IGDModule1
+    Public mLicenseKey As String
+
+
+End Module
