@@ -1,5 +1,22 @@
 Partial Public Class Form1StartForm
     Inherits System.Windows.Forms.Form
+    Dim baseprice As Double
+    Dim increase1 As Double
+    Dim increase2 As Double
+    Dim increase3 As Double
+    Dim increase4 As Double
+    Dim index1 As Double
+    Dim index2 As Double
+    Dim index3 As Double
+    Dim index4 As Double
+    Dim percentYr2 As Double
+    Dim percentYr3 As Double
+    Dim percentYr4 As Double
+    Dim percentYr5 As Double
+    Dim yr2price As Double
+    Dim yr3price As Double
+    Dim yr4price As Double
+    Dim yr5price As Double
 
     ''' <summary>
     ''' Converts the single price in TextBox111 into ten outputs: dollar and euro amounts per CCF,

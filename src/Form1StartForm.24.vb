@@ -11,6 +11,35 @@ Imports Microsoft.Win32
 
 Partial Public Class Form1StartForm
     Inherits System.Windows.Forms.Form
+    Dim Bar As Double
+    Dim cc As Double
+    Dim Celsius As Double
+    Dim DailyUse As Double
+    Dim EvapGals As Double
+    Dim EvapLiters As Double
+    Dim EvapNm3 As Double
+    Dim EvapRate As Double
+    Dim EvapSCF As Double
+    Dim Fahren As Double
+    Dim ft3 As Double
+    Dim GasChoice As Integer
+    Dim in3 As Double
+    Dim InchesH2O As Double
+    Dim Kelvin As Double
+    Dim kPa As Double
+    Dim L As Double
+    Dim LiqGal As Double
+    Dim LiqLit As Double
+    Dim m3 As Double
+    Dim MPa As Double
+    Dim Pressure As Double
+    Dim PSI As Double
+    Dim Rankine As Double
+    Dim TankFlow As Double
+    Dim Temperature As Double
+    Dim Torr As Double
+    Dim VentLoss As Double
+    Dim Vol As Double
 
     Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
 

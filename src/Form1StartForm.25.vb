@@ -2,6 +2,34 @@ Imports QlmLicenseLib
 Imports System.Drawing.Printing
 Partial Public Class Form1StartForm
     Inherits System.Windows.Forms.Form
+    Dim BTU As Double
+    Dim BTUh As Double
+    Dim Density As Double
+    Dim Energy As Double
+    Dim fpm As Double
+    Dim fps As Double
+    Dim ftlb As Double
+    Dim ftlbs As Double
+    Dim gcm3 As Double
+    Dim hph As Double
+    Dim J As Double
+    Dim kcal As Double
+    Dim kgL As Double
+    Dim kgm3 As Double
+    Dim kJ As Double
+    Dim kmh As Double
+    Dim kts As Double
+    Dim kWh As Double
+    Dim lbft3 As Double
+    Dim lbgal As Double
+    Dim lbin3 As Double
+    Dim MJ As Double
+    Dim mph As Double
+    Dim mps As Double
+    Dim MWh As Double
+    Dim Power As Double
+    Dim Velo As Double
+    Dim Wh As Double
 
     ''' <summary>
     ''' Every branch first turns the input into feet per second and derives the other units from
