@@ -7,7 +7,7 @@ Imports InteractiveStudios.QlmLicenseLib
 Partial Public Class Form1StartForm
     Inherits System.Windows.Forms.Form
 
-    Private license As QlmLicense
+    Private license As New QlmLicense
     ''' <summary>
     ''' This stays Nothing until ValidateLicense sets it to True. With Option Strict Off, an If test
     ''' on Nothing reads as False.
@@ -299,7 +299,7 @@ Partial Public Class Form1StartForm
 
     End Sub
 
-    Private Sub Form1StartForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1StartForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CheckLicense()
     End Sub
 

@@ -31,7 +31,7 @@ Public Class GasConversionsTests
         Using form As New Form1StartForm
             form.TextBox3.Text = "kept"
             Dim shown = Answering(Sub() Click(form.Button1))
-            Assert.Equal(New String() {"Number needed"}, shown.ToArray())
+            Assert.Equal("Number needed", shown.Single().Caption)
             Assert.Equal("kept", form.TextBox3.Text)
             Assert.Equal("", form.TextBox24.Text)
         End Using
