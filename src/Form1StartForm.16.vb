@@ -703,6 +703,632 @@ Partial Public Class Form1StartForm
 
     End Sub
     ''' <summary>
+    ''' Nitrogen. This follows the same layout and button-to-unit mapping as Button1_Click.
+    ''' </summary>
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If TextBox1.Text = "" OrElse Not IsNumeric(TextBox1.Text) Then
+
+            MessageBox.Show("Please enter a numeric Quantity value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+
+            TextBox1.Focus()
+
+            Exit Sub
+
+        End If
+
+        quant = CDbl(TextBox1.Text)
+
+        TextBox24.Text = "Nitrogen"
+
+        If RadioButton1.Checked Then
+
+            lbs = quant * 0.07246
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant * 0.03286
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = lbs / 2205
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant * 0.02628
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant * 0.01074
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant * 0.04065
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+        If RadioButton2.Checked Then
+
+            lbs = quant * 2.757
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant * 1.2506
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = lbs / 2205
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant * 38.04
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant * 0.4085
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant * 1.547
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+        If RadioButton4.Checked Then
+
+            lbs = quant
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant * 0.453515
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = lbs / 2205
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant * 13.8
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant * 0.3627
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant * 0.1482
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant * 0.561
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+        If RadioButton3.Checked Then
+
+            lbs = quant * 2.205
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = lbs / 2205
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant * 30.43
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant * 0.7996
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant * 0.3268
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant * 1.237
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+        If RadioButton5.Checked Then
+
+            lbs = quant * 2205
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant * 1000
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = quant
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant * 30430
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant * 799.6
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant * 326.8
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant * 1237
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+        If RadioButton7.Checked Then
+
+            lbs = quant * 6.747
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant * 3.06
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = lbs / 2205
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant * 93.11
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant * 2.448
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant * 3.785
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+        If RadioButton6.Checked Then
+
+            lbs = quant * 1.783
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant * 0.8084
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = lbs / 2205
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant * 24.6
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant * 0.6464
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant * 0.2642
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Hydrogen. This follows the same layout and button-to-unit mapping as Button1_Click.
+    ''' </summary>
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        If TextBox1.Text = "" OrElse Not IsNumeric(TextBox1.Text) Then
+
+            MessageBox.Show("Please enter a numeric Quantity value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+
+            TextBox1.Focus()
+
+            Exit Sub
+
+        End If
+
+        quant = CDbl(TextBox1.Text)
+
+        TextBox24.Text = "Hydrogen"
+
+        If RadioButton1.Checked Then
+
+            lbs = quant * 0.005208
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant * 0.002362
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = lbs / 2205
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant * 0.02628
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant * 0.008818
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant * 0.03337
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+        If RadioButton2.Checked Then
+
+            lbs = quant * 0.1981
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant * 0.08988
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = lbs / 2205
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant * 38.04
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant * 0.3354
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant * 1.269
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+        If RadioButton4.Checked Then
+
+            lbs = quant
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant * 0.453515
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = lbs / 2205
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant * 192
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant * 5.047
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant * 1.693
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant * 6.408
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+        If RadioButton3.Checked Then
+
+            lbs = quant * 2.205
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = lbs / 2205
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant * 423.4
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant * 11.13
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant * 3.733
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant * 14.13
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+        If RadioButton5.Checked Then
+
+            lbs = quant * 2205
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant * 1000
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = quant
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant * 423400
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant * 11130
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant * 3733
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant * 14130
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+        If RadioButton7.Checked Then
+
+            lbs = quant * 0.5907
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant * 0.2679
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = lbs / 2205
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant * 113.41
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant * 2.981
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant * 3.785
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+        If RadioButton6.Checked Then
+
+            lbs = quant * 0.1561
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant * 0.07077
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = lbs / 2205
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant * 29.96
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant * 0.7881
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant * 0.2642
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Helium. This follows the same layout and button-to-unit mapping as Button1_Click.
+    ''' </summary>
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        If TextBox1.Text = "" OrElse Not IsNumeric(TextBox1.Text) Then
+
+            MessageBox.Show("Please enter a numeric Quantity value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+
+            TextBox1.Focus()
+
+            Exit Sub
+
+        End If
+
+        quant = CDbl(TextBox1.Text)
+
+        TextBox24.Text = "Helium"
+
+        If RadioButton1.Checked Then
+
+            lbs = quant * 0.01034
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant * 0.004689
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = lbs / 2205
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant * 0.02628
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant * 0.009921
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant * 0.03755
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+        If RadioButton2.Checked Then
+
+            lbs = quant * 0.3933
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant * 0.1784
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = lbs / 2205
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant * 38.04
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant * 0.3774
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant * 1.429
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+        If RadioButton4.Checked Then
+
+            lbs = quant
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant * 0.453515
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = lbs / 2205
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant * 96.71
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant * 2.542
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant * 0.9594
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant * 3.631
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+        If RadioButton3.Checked Then
+
+            lbs = quant * 2.205
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = lbs / 2205
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant * 213.2
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant * 5.606
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant * 2.116
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant * 8.007
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+        If RadioButton5.Checked Then
+
+            lbs = quant * 2205
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant * 1000
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = quant
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant * 213200
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant * 5606
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant * 2116
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant * 8007
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+        If RadioButton7.Checked Then
+
+            lbs = quant * 1.042
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant * 0.4727
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = lbs / 2205
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant * 100.8
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant * 2.65
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant * 3.785
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+        If RadioButton6.Checked Then
+
+            lbs = quant * 0.2754
+            TextBox3.Text = Format(lbs, "##,#0.000") + " lbs"
+
+            'kg
+            kg = quant * 0.1249
+            TextBox4.Text = Format(kg, "##,#0.000") + " kg"
+
+            'tons
+            tons = lbs / 2205
+            TextBox9.Text = Format(tons, "##,#0.000") + " ton"
+
+            SCF = quant * 26.63
+            TextBox6.Text = Format(SCF, "##,#0.000") + " SCF"
+
+            Nm3 = quant * 0.6998
+            TextBox5.Text = Format(Nm3, "##,#0.000") + " Nm3"
+
+            gal = quant * 0.2642
+            TextBox8.Text = Format(gal, "##,#0.000") + " gallon"
+
+            liter = quant
+            TextBox7.Text = Format(liter, "##,#0.000") + " liter"
+
+        End If
+
+    End Sub
+    ''' <summary>
     ''' This clears the input, the gas name and every result box. The fields above are not reset,
     ''' but the next conversion overwrites them.
     ''' </summary>

@@ -342,4 +342,308 @@ Partial Public Class Form1StartForm
         End If
     End Sub
 
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
+        ' Helium pricing
+        If TextBox111.Text = "" Then
+            MessageBox.Show("Please enter a numeric Price value", "Number needed", _
+            MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            TextBox111.Focus()
+            Exit Sub
+        End If
+        price = CDbl(TextBox111.Text)
+        TextBox112.Text = "Helium pricing"
+        If RadioButton10.Checked Then
+            ' DOLLAR/CCF
+            dollarCCF = price
+            TextBox114.Text = Format(dollarCCF, "##,#0.000") ' DOLLAR/CCF
+            dollarNm = dollarCCF * 0.01 * 38.04
+            TextBox254.Text = Format(dollarNm, "##,#0.000") ' DOLLAR/Nm3
+            dollarLb = price * 0.01 * 96.71
+            TextBox113.Text = Format(dollarLb, "##,#0.000") ' DOLLAR/lb
+            dollarTon = dollarLb * 2205
+            TextBox115.Text = Format(dollarTon, "##,#0.00") ' DOLLAR/Ton
+            euroNm = price * (1 / exrate) * 0.01 * 38.04
+            TextBox117.Text = Format(euroNm, "##,#0.000") ' EURO/Nm3
+            euroCCF = price * (1 / exrate)
+            TextBox253.Text = Format(euroCCF, "##,#0.000") ' EURO/CCF
+            euroKg = price * (1 / exrate) * 0.01 * 213.2
+            TextBox116.Text = Format(euroKg, "##,#0.000") ' EURO/kg
+            euroTon = price * (1 / exrate) * 0.01 * 213200
+            If exrate = 1 Then euroTon = dollarTon
+            TextBox118.Text = Format(euroTon, "##,#0.00") ' EURO/Ton
+            dollarKg = price * 0.01 * 213.2
+            TextBox256.Text = Format(dollarKg, "##,#0.000") ' DOLLAR/kg
+            euroLb = price * (1 / exrate) * 0.01 * 96.71
+            TextBox255.Text = Format(euroLb, "##,#0.000") ' EURO/lb
+        End If
+        If RadioButton12.Checked Then
+            ' lb
+            dollarCCF = price * (1 / 96.71) * 100
+            TextBox114.Text = Format(dollarCCF, "##,#0.000") ' DOLLAR/CCF
+            dollarNm = price * 0.3933
+            TextBox254.Text = Format(dollarNm, "##,#0.000") ' DOLLAR/Nm3
+            dollarLb = price
+            TextBox113.Text = Format(dollarLb, "##,#0.000") ' DOLLAR/lb
+            dollarTon = dollarLb * 2205
+            TextBox115.Text = Format(dollarTon, "##,#0.00") ' DOLLAR/Ton
+            euroNm = price * (1 / exrate) * 0.3933
+            TextBox117.Text = Format(euroNm, "##,#0.000") ' EURO/Nm3
+            euroCCF = price * (1 / exrate) * (1 / 96.71) * 100
+            TextBox253.Text = Format(euroCCF, "##,#0.000") ' EURO/CCF
+            euroKg = price * (1 / exrate) * 2.204998732125729
+            TextBox116.Text = Format(euroKg, "##,#0.000") ' EURO/kg
+            euroTon = euroKg * 1000
+            If exrate = 1 Then euroTon = dollarTon
+            TextBox118.Text = Format(euroTon, "##,#0.00") ' EURO/Ton
+            dollarKg = price * 2.205
+            TextBox256.Text = Format(dollarKg, "##,#0.000") ' DOLLAR/kg
+            euroLb = price * (1 / exrate)
+            TextBox255.Text = Format(euroLb, "##,#0.000") ' EURO/lb
+        End If
+        If RadioButton11.Checked Then
+            ' Ton
+            dollarCCF = price * (1 / 213200) * 100
+            TextBox114.Text = Format(dollarCCF, "##,#0.000") ' DOLLAR/CCF
+            dollarNm = price * 0.0001784
+            TextBox254.Text = Format(dollarNm, "##,#0.000") ' DOLLAR/Nm3
+            dollarLb = price * 0.00045351473922902497
+            TextBox113.Text = Format(dollarLb, "##,#0.000") ' DOLLAR/lb
+            dollarTon = price
+            TextBox115.Text = Format(dollarTon, "##,#0.00") ' DOLLAR/Ton
+            euroNm = price * (1 / exrate) * 0.0001784
+            TextBox117.Text = Format(euroNm, "##,#0.000") ' EURO/Nm3
+            euroCCF = price * (1 / exrate) * (1 / 213200) * 100
+            TextBox253.Text = Format(euroCCF, "##,#0.000") ' EURO/CCF
+            euroKg = price * (1 / exrate) * 0.001
+            TextBox116.Text = Format(euroKg, "##,#0.000") ' EURO/kg
+            euroTon = price * (1 / exrate)
+            TextBox118.Text = Format(euroTon, "##,#0.00") ' EURO/Ton
+            dollarKg = price * 0.001
+            TextBox256.Text = Format(dollarKg, "##,#0.000") ' DOLLAR/kg
+            euroLb = price * (1 / exrate) * 0.00045351473922902497
+            TextBox255.Text = Format(euroLb, "##,#0.000") ' EURO/lb
+        End If
+        If RadioButton14.Checked Then
+            ' Nm3
+            dollarCCF = price * exrate * (1 / 38.04) * 100
+            TextBox114.Text = Format(dollarCCF, "##,#0.000") ' DOLLAR/CCF
+            dollarNm = price * exrate
+            TextBox254.Text = Format(dollarNm, "##,#0.000") ' DOLLAR/Nm3
+            dollarLb = price * exrate * 2.542
+            TextBox113.Text = Format(dollarLb, "##,#0.000") ' DOLLAR/lb
+            dollarTon = dollarLb * 2205
+            TextBox115.Text = Format(dollarTon, "##,#0.00") ' DOLLAR/Ton
+            euroNm = price
+            TextBox117.Text = Format(euroNm, "##,#0.000") ' EURO/Nm3
+            euroCCF = price * (1 / 38.04) * 100
+            TextBox253.Text = Format(euroCCF, "##,#0.000") ' EURO/CCF
+            euroKg = price * 5.606
+            TextBox116.Text = Format(euroKg, "##,#0.000") ' EURO/kg
+            euroTon = euroKg * 1000
+            TextBox118.Text = Format(euroTon, "##,#0.00") ' EURO/Ton
+            dollarKg = price * exrate * 5.606
+            TextBox256.Text = Format(dollarKg, "##,#0.000") ' DOLLAR/kg
+            euroLb = price * 2.542
+            TextBox255.Text = Format(euroLb, "##,#0.000") ' EURO/lb
+        End If
+        If RadioButton15.Checked Then
+            ' kg
+            dollarCCF = price * exrate * (1 / 213.2) * 100
+            TextBox114.Text = Format(dollarCCF, "##,#0.000") ' DOLLAR/CCF
+            dollarNm = price * exrate * 0.1784
+            TextBox254.Text = Format(dollarNm, "##,#0.000") ' DOLLAR/Nm3
+            dollarLb = price * exrate * 0.4535147392290249
+            TextBox113.Text = Format(dollarLb, "##,#0.000") ' DOLLAR/lb
+            dollarTon = dollarLb * 2205
+            TextBox115.Text = Format(dollarTon, "##,#0.00") ' DOLLAR/Ton
+            euroNm = price * 0.1784
+            TextBox117.Text = Format(euroNm, "##,#0.000") ' EURO/Nm3
+            euroCCF = price * (1 / 213.2) * 100
+            TextBox253.Text = Format(euroCCF, "##,#0.000") ' EURO/CCF
+            euroKg = price
+            TextBox116.Text = Format(euroKg, "##,#0.000") ' EURO/kg
+            euroTon = euroKg * 1000
+            TextBox118.Text = Format(euroTon, "##,#0.00") ' EURO/Ton
+            dollarKg = price * exrate
+            TextBox256.Text = Format(dollarKg, "##,#0.000") ' DOLLAR/kg
+            euroLb = price * 0.4535147392290249
+            TextBox255.Text = Format(euroLb, "##,#0.000") ' EURO/lb
+        End If
+        If RadioButton13.Checked Then
+            ' Mg
+            dollarCCF = price * exrate * (1 / 213200) * 100
+            TextBox114.Text = Format(dollarCCF, "##,#0.000") ' DOLLAR/CCF
+            dollarNm = price * exrate * 0.0001784
+            TextBox254.Text = Format(dollarNm, "##,#0.000") ' DOLLAR/Nm3
+            dollarLb = price * exrate * 0.00045351473922902497
+            TextBox113.Text = Format(dollarLb, "##,#0.000") ' DOLLAR/lb
+            dollarTon = price * exrate
+            TextBox115.Text = Format(dollarTon, "##,#0.00") ' DOLLAR/Ton
+            euroNm = price * 0.0001784
+            TextBox117.Text = Format(euroNm, "##,#0.000") ' EURO/Nm3
+            euroCCF = price * (1 / 213200) * 100
+            TextBox253.Text = Format(euroCCF, "##,#0.000") ' EURO/CCF
+            euroKg = price * 0.001
+            TextBox116.Text = Format(euroKg, "##,#0.000") ' EURO/kg
+            euroTon = price
+            TextBox118.Text = Format(euroTon, "##,#0.00") ' EURO/Ton
+            dollarKg = price * exrate * 0.001
+            TextBox256.Text = Format(dollarKg, "##,#0.000") ' DOLLAR/kg
+            euroLb = price * 0.00045351473922902497
+            TextBox255.Text = Format(euroLb, "##,#0.000") ' EURO/lb
+        End If
+    End Sub
+
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
+        ' Carbon Dioxide pricing
+        If TextBox111.Text = "" Then
+            MessageBox.Show("Please enter a numeric Price value", "Number needed", _
+            MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            TextBox111.Focus()
+            Exit Sub
+        End If
+        price = CDbl(TextBox111.Text)
+        TextBox112.Text = "Carbon Dioxide pricing"
+        If RadioButton10.Checked Then
+            ' DOLLAR/CCF
+            dollarCCF = price
+            TextBox114.Text = Format(dollarCCF, "##,#0.000") ' DOLLAR/CCF
+            dollarNm = dollarCCF * 0.01 * 38.04
+            TextBox254.Text = Format(dollarNm, "##,#0.000") ' DOLLAR/Nm3
+            dollarLb = price * 0.01 * 8.741
+            TextBox113.Text = Format(dollarLb, "##,#0.000") ' DOLLAR/lb
+            dollarTon = dollarLb * 2205
+            TextBox115.Text = Format(dollarTon, "##,#0.00") ' DOLLAR/Ton
+            euroNm = price * (1 / exrate) * 0.01 * 38.04
+            TextBox117.Text = Format(euroNm, "##,#0.000") ' EURO/Nm3
+            euroCCF = price * (1 / exrate)
+            TextBox253.Text = Format(euroCCF, "##,#0.000") ' EURO/CCF
+            euroKg = price * (1 / exrate) * 0.01 * 19.253
+            TextBox116.Text = Format(euroKg, "##,#0.000") ' EURO/kg
+            euroTon = price * (1 / exrate) * 0.01 * 19253
+            If exrate = 1 Then euroTon = dollarTon
+            TextBox118.Text = Format(euroTon, "##,#0.00") ' EURO/Ton
+            dollarKg = price * 0.01 * 19.253
+            TextBox256.Text = Format(dollarKg, "##,#0.000") ' DOLLAR/kg
+            euroLb = price * (1 / exrate) * 0.01 * 8.741
+            TextBox255.Text = Format(euroLb, "##,#0.000") ' EURO/lb
+        End If
+        If RadioButton12.Checked Then
+            ' lb
+            dollarCCF = price * (1 / 8.741) * 100
+            TextBox114.Text = Format(dollarCCF, "##,#0.000") ' DOLLAR/CCF
+            dollarNm = price * 4.359
+            TextBox254.Text = Format(dollarNm, "##,#0.000") ' DOLLAR/Nm3
+            dollarLb = price
+            TextBox113.Text = Format(dollarLb, "##,#0.000") ' DOLLAR/lb
+            dollarTon = dollarLb * 2205
+            TextBox115.Text = Format(dollarTon, "##,#0.00") ' DOLLAR/Ton
+            euroNm = price * (1 / exrate) * 4.359
+            TextBox117.Text = Format(euroNm, "##,#0.000") ' EURO/Nm3
+            euroCCF = price * (1 / exrate) * (1 / 8.741) * 100
+            TextBox253.Text = Format(euroCCF, "##,#0.000") ' EURO/CCF
+            euroKg = price * (1 / exrate) * 2.204998732125729
+            TextBox116.Text = Format(euroKg, "##,#0.000") ' EURO/kg
+            euroTon = euroKg * 1000
+            If exrate = 1 Then euroTon = dollarTon
+            TextBox118.Text = Format(euroTon, "##,#0.00") ' EURO/Ton
+            dollarKg = price * 2.205
+            TextBox256.Text = Format(dollarKg, "##,#0.000") ' DOLLAR/kg
+            euroLb = price * (1 / exrate)
+            TextBox255.Text = Format(euroLb, "##,#0.000") ' EURO/lb
+        End If
+        If RadioButton11.Checked Then
+            ' Ton
+            dollarCCF = price * (1 / 19253) * 100
+            TextBox114.Text = Format(dollarCCF, "##,#0.000") ' DOLLAR/CCF
+            dollarNm = price * 0.0019772
+            TextBox254.Text = Format(dollarNm, "##,#0.000") ' DOLLAR/Nm3
+            dollarLb = price * 0.00045351473922902497
+            TextBox113.Text = Format(dollarLb, "##,#0.000") ' DOLLAR/lb
+            dollarTon = price
+            TextBox115.Text = Format(dollarTon, "##,#0.00") ' DOLLAR/Ton
+            euroNm = price * (1 / exrate) * 0.0019772
+            TextBox117.Text = Format(euroNm, "##,#0.000") ' EURO/Nm3
+            euroCCF = price * (1 / exrate) * (1 / 19253) * 100
+            TextBox253.Text = Format(euroCCF, "##,#0.000") ' EURO/CCF
+            euroKg = price * (1 / exrate) * 0.001
+            TextBox116.Text = Format(euroKg, "##,#0.000") ' EURO/kg
+            euroTon = price * (1 / exrate)
+            TextBox118.Text = Format(euroTon, "##,#0.00") ' EURO/Ton
+            dollarKg = price * 0.001
+            TextBox256.Text = Format(dollarKg, "##,#0.000") ' DOLLAR/kg
+            euroLb = price * (1 / exrate) * 0.00045351473922902497
+            TextBox255.Text = Format(euroLb, "##,#0.000") ' EURO/lb
+        End If
+        If RadioButton14.Checked Then
+            ' Nm3
+            dollarCCF = price * exrate * (1 / 38.04) * 100
+            TextBox114.Text = Format(dollarCCF, "##,#0.000") ' DOLLAR/CCF
+            dollarNm = price * exrate
+            TextBox254.Text = Format(dollarNm, "##,#0.000") ' DOLLAR/Nm3
+            dollarLb = price * exrate * 0.2294
+            TextBox113.Text = Format(dollarLb, "##,#0.000") ' DOLLAR/lb
+            dollarTon = dollarLb * 2205
+            TextBox115.Text = Format(dollarTon, "##,#0.00") ' DOLLAR/Ton
+            euroNm = price
+            TextBox117.Text = Format(euroNm, "##,#0.000") ' EURO/Nm3
+            euroCCF = price * (1 / 38.04) * 100
+            TextBox253.Text = Format(euroCCF, "##,#0.000") ' EURO/CCF
+            euroKg = price * 0.5058
+            TextBox116.Text = Format(euroKg, "##,#0.000") ' EURO/kg
+            euroTon = euroKg * 1000
+            TextBox118.Text = Format(euroTon, "##,#0.00") ' EURO/Ton
+            dollarKg = price * exrate * 0.5058
+            TextBox256.Text = Format(dollarKg, "##,#0.000") ' DOLLAR/kg
+            euroLb = price * 0.2294
+            TextBox255.Text = Format(euroLb, "##,#0.000") ' EURO/lb
+        End If
+        If RadioButton15.Checked Then
+            ' kg
+            dollarCCF = price * exrate * (1 / 19.253) * 100
+            TextBox114.Text = Format(dollarCCF, "##,#0.000") ' DOLLAR/CCF
+            dollarNm = price * exrate * 1.9772
+            TextBox254.Text = Format(dollarNm, "##,#0.000") ' DOLLAR/Nm3
+            dollarLb = price * exrate * 0.4535147392290249
+            TextBox113.Text = Format(dollarLb, "##,#0.000") ' DOLLAR/lb
+            dollarTon = dollarLb * 2205
+            TextBox115.Text = Format(dollarTon, "##,#0.00") ' DOLLAR/Ton
+            euroNm = price * 1.9772
+            TextBox117.Text = Format(euroNm, "##,#0.000") ' EURO/Nm3
+            euroCCF = price * (1 / 19.253) * 100
+            TextBox253.Text = Format(euroCCF, "##,#0.000") ' EURO/CCF
+            euroKg = price
+            TextBox116.Text = Format(euroKg, "##,#0.000") ' EURO/kg
+            euroTon = euroKg * 1000
+            TextBox118.Text = Format(euroTon, "##,#0.00") ' EURO/Ton
+            dollarKg = price * exrate
+            TextBox256.Text = Format(dollarKg, "##,#0.000") ' DOLLAR/kg
+            euroLb = price * 0.4535147392290249
+            TextBox255.Text = Format(euroLb, "##,#0.000") ' EURO/lb
+        End If
+        If RadioButton13.Checked Then
+            ' Mg
+            dollarCCF = price * exrate * (1 / 19253) * 100
+            TextBox114.Text = Format(dollarCCF, "##,#0.000") ' DOLLAR/CCF
+            dollarNm = price * exrate * 0.0019772
+            TextBox254.Text = Format(dollarNm, "##,#0.000") ' DOLLAR/Nm3
+            dollarLb = price * exrate * 0.00045351473922902497
+            TextBox113.Text = Format(dollarLb, "##,#0.000") ' DOLLAR/lb
+            dollarTon = price * exrate
+            TextBox115.Text = Format(dollarTon, "##,#0.00") ' DOLLAR/Ton
+            euroNm = price * 0.0019772
+            TextBox117.Text = Format(euroNm, "##,#0.000") ' EURO/Nm3
+            euroCCF = price * (1 / 19253) * 100
+            TextBox253.Text = Format(euroCCF, "##,#0.000") ' EURO/CCF
+            euroKg = price * 0.001
+            TextBox116.Text = Format(euroKg, "##,#0.000") ' EURO/kg
+            euroTon = price
+            TextBox118.Text = Format(euroTon, "##,#0.00") ' EURO/Ton
+            dollarKg = price * exrate * 0.001
+            TextBox256.Text = Format(dollarKg, "##,#0.000") ' DOLLAR/kg
+            euroLb = price * 0.00045351473922902497
+            TextBox255.Text = Format(euroLb, "##,#0.000") ' EURO/lb
+        End If
+    End Sub
+
 End Class

@@ -37,4 +37,50 @@ Public Class GasConversionsTests
         End Using
     End Sub
 
+    Private Sub Convert(ByVal form As Form1StartForm, ByVal quantity As String, ByVal unit As RadioButton, ByVal gas As Button)
+        form.TextBox1.Text = quantity
+        unit.Checked = True
+        Click(gas)
+    End Sub
+
+    <Fact>
+    Public Sub Nitrogen()
+        Using form As New Form1StartForm
+            Convert(form, "100", form.RadioButton4, form.Button3)
+            Assert.Equal("Nitrogen", form.TextBox24.Text)
+            Assert.Equal("1,380.000 SCF", form.TextBox6.Text)
+            Assert.Equal("36.270 Nm3", form.TextBox5.Text)
+            Convert(form, "1000", form.RadioButton1, form.Button3)
+            Assert.Equal("72.460 lbs", form.TextBox3.Text)
+            Assert.Equal("40.650 liter", form.TextBox7.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Hydrogen()
+        Using form As New Form1StartForm
+            Convert(form, "10", form.RadioButton3, form.Button4)
+            Assert.Equal("Hydrogen", form.TextBox24.Text)
+            Assert.Equal("22.050 lbs", form.TextBox3.Text)
+            Assert.Equal("4,234.000 SCF", form.TextBox6.Text)
+            Convert(form, "100", form.RadioButton7, form.Button4)
+            Assert.Equal("11,341.000 SCF", form.TextBox6.Text)
+            Assert.Equal("26.790 kg", form.TextBox4.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Helium()
+        Using form As New Form1StartForm
+            Convert(form, "2", form.RadioButton5, form.Button5)
+            Assert.Equal("Helium", form.TextBox24.Text)
+            Assert.Equal("426,400.000 SCF", form.TextBox6.Text)
+            Assert.Equal("4,410.000 lbs", form.TextBox3.Text)
+            Assert.Equal("2.000 ton", form.TextBox9.Text)
+            Convert(form, "1000", form.RadioButton6, form.Button5)
+            Assert.Equal("26,630.000 SCF", form.TextBox6.Text)
+            Assert.Equal("275.400 lbs", form.TextBox3.Text)
+        End Using
+    End Sub
+
 End Class
