@@ -281,7 +281,7 @@ Partial Public Class Form1StartForm
 
     End Sub
 
-    Private Sub TextBox423_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox423_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox423.KeyPress
         If Char.IsControl(e.KeyChar) Then
             Return
         End If
@@ -294,7 +294,7 @@ Partial Public Class Form1StartForm
         End If
     End Sub
 
-    Private Sub TextBox430_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox430_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox430.KeyPress
         If Char.IsControl(e.KeyChar) Then
             Return
         End If
@@ -306,7 +306,7 @@ Partial Public Class Form1StartForm
         End If
     End Sub
 
-    Private Sub TextBox441_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox441_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox441.KeyPress
         If Char.IsControl(e.KeyChar) Then
             Return
         End If
@@ -318,7 +318,7 @@ Partial Public Class Form1StartForm
         End If
     End Sub
 
-    Private Sub TextBox448_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox448_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox448.KeyPress
         If Char.IsControl(e.KeyChar) Then
             Return
         End If
@@ -331,7 +331,7 @@ Partial Public Class Form1StartForm
         End If
     End Sub
 
-    Private Sub TextBox455_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox455_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox455.KeyPress
         If Char.IsControl(e.KeyChar) Then
             Return
         End If

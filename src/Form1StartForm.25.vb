@@ -30,13 +30,36 @@ Partial Public Class Form1StartForm
     Dim Power As Double
     Dim Velo As Double
     Dim Wh As Double
+    Dim Weight As Double
+    Dim oz As Double
+    Dim g As Double
+    Dim USton As Double
+    Dim MetricTon As Double
+    Dim Length As Double
+    Dim inch As Double
+    Dim ft As Double
+    Dim yd As Double
+    Dim mile As Double
+    Dim meter As Double
+    Dim mm As Double
+    Dim cm As Double
+    Dim km As Double
+    Dim Area As Double
+    Dim sqin As Double
+    Dim sqft As Double
+    Dim acre As Double
+    Dim sqmi As Double
+    Dim sqm As Double
+    Dim sqcm As Double
+    Dim ha As Double
+    Dim sqkm As Double
 
     ''' <summary>
     ''' Every branch first turns the input into feet per second and derives the other units from
     ''' that. A new unit needs only its own line into fps and one more output. If no radio button is
     ''' checked, nothing is computed and the result boxes keep their last values.
     ''' </summary>
-    Private Sub Button48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button48.Click
         '
         ' Velocity Conversions
         '
@@ -164,7 +187,7 @@ Partial Public Class Form1StartForm
 
     End Sub
 
-    Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
         '
         ' Energy Conversions
         '
@@ -449,7 +472,499 @@ Partial Public Class Form1StartForm
 
 
     ''' <summary>
-    ''' Empties fields that none of the conversion handlers here read or write.
+    ''' Every branch first turns the input into pounds (1 lb = 16 oz = 453.59237 g) and derives the
+    ''' other units from that.
+    ''' </summary>
+    Private Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button45.Click
+        '
+        ' Weight Conversions
+        '
+        If TextBox423.Text = "" Then
+            MessageBox.Show("Please enter a Weight value.", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            TextBox423.Focus()
+            Exit Sub
+        End If
+        Weight = CDbl(TextBox423.Text)
+        '
+        ' oz
+        '
+        If RadioButton85.Checked = True Then
+            lbs = Weight / 16
+            oz = lbs * 16
+            g = lbs * 453.59237
+            kg = g / 1000
+            USton = lbs / 2000
+            MetricTon = kg / 1000
+            TextBox422.Text = Format(oz, "##,##0.000")
+            TextBox421.Text = Format(lbs, "##,##0.000")
+            TextBox418.Text = Format(USton, "##,##0.000")
+            TextBox420.Text = Format(g, "##,##0.000")
+            TextBox419.Text = Format(kg, "##,##0.000")
+            TextBox417.Text = Format(MetricTon, "##,##0.000")
+        End If
+        '
+        ' lb
+        '
+        If RadioButton84.Checked = True Then
+            lbs = Weight
+            oz = lbs * 16
+            g = lbs * 453.59237
+            kg = g / 1000
+            USton = lbs / 2000
+            MetricTon = kg / 1000
+            TextBox422.Text = Format(oz, "##,##0.000")
+            TextBox421.Text = Format(lbs, "##,##0.000")
+            TextBox418.Text = Format(USton, "##,##0.000")
+            TextBox420.Text = Format(g, "##,##0.000")
+            TextBox419.Text = Format(kg, "##,##0.000")
+            TextBox417.Text = Format(MetricTon, "##,##0.000")
+        End If
+        '
+        ' g
+        '
+        If RadioButton83.Checked = True Then
+            lbs = Weight / 453.59237
+            oz = lbs * 16
+            g = lbs * 453.59237
+            kg = g / 1000
+            USton = lbs / 2000
+            MetricTon = kg / 1000
+            TextBox422.Text = Format(oz, "##,##0.000")
+            TextBox421.Text = Format(lbs, "##,##0.000")
+            TextBox418.Text = Format(USton, "##,##0.000")
+            TextBox420.Text = Format(g, "##,##0.000")
+            TextBox419.Text = Format(kg, "##,##0.000")
+            TextBox417.Text = Format(MetricTon, "##,##0.000")
+        End If
+        '
+        ' kg
+        '
+        If RadioButton82.Checked = True Then
+            lbs = Weight * 1000 / 453.59237
+            oz = lbs * 16
+            g = lbs * 453.59237
+            kg = g / 1000
+            USton = lbs / 2000
+            MetricTon = kg / 1000
+            TextBox422.Text = Format(oz, "##,##0.000")
+            TextBox421.Text = Format(lbs, "##,##0.000")
+            TextBox418.Text = Format(USton, "##,##0.000")
+            TextBox420.Text = Format(g, "##,##0.000")
+            TextBox419.Text = Format(kg, "##,##0.000")
+            TextBox417.Text = Format(MetricTon, "##,##0.000")
+        End If
+        '
+        ' US ton
+        '
+        If RadioButton81.Checked = True Then
+            lbs = Weight * 2000
+            oz = lbs * 16
+            g = lbs * 453.59237
+            kg = g / 1000
+            USton = lbs / 2000
+            MetricTon = kg / 1000
+            TextBox422.Text = Format(oz, "##,##0.000")
+            TextBox421.Text = Format(lbs, "##,##0.000")
+            TextBox418.Text = Format(USton, "##,##0.000")
+            TextBox420.Text = Format(g, "##,##0.000")
+            TextBox419.Text = Format(kg, "##,##0.000")
+            TextBox417.Text = Format(MetricTon, "##,##0.000")
+        End If
+        '
+        ' metric ton
+        '
+        If RadioButton80.Checked = True Then
+            lbs = Weight * 1000000 / 453.59237
+            oz = lbs * 16
+            g = lbs * 453.59237
+            kg = g / 1000
+            USton = lbs / 2000
+            MetricTon = kg / 1000
+            TextBox422.Text = Format(oz, "##,##0.000")
+            TextBox421.Text = Format(lbs, "##,##0.000")
+            TextBox418.Text = Format(USton, "##,##0.000")
+            TextBox420.Text = Format(g, "##,##0.000")
+            TextBox419.Text = Format(kg, "##,##0.000")
+            TextBox417.Text = Format(MetricTon, "##,##0.000")
+        End If
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Every branch first turns the input into feet (1 ft = 12 in = 0.3048 m) and derives the other
+    ''' units from that.
+    ''' </summary>
+    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button46.Click
+        '
+        ' Length Conversions
+        '
+        If TextBox430.Text = "" Then
+            MessageBox.Show("Please enter a Length value.", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            TextBox430.Focus()
+            Exit Sub
+        End If
+        Length = CDbl(TextBox430.Text)
+        '
+        ' inch
+        '
+        If RadioButton91.Checked = True Then
+            ft = Length / 12
+            inch = ft * 12
+            yd = ft / 3
+            mile = ft / 5280
+            meter = ft * 0.3048
+            mm = meter * 1000
+            cm = meter * 100
+            km = meter / 1000
+            TextBox429.Text = Format(inch, "##,##0.000")
+            TextBox428.Text = Format(ft, "##,##0.000")
+            TextBox425.Text = Format(yd, "##,##0.000")
+            TextBox432.Text = Format(mile, "##,##0.000")
+            TextBox427.Text = Format(mm, "##,##0.000")
+            TextBox426.Text = Format(cm, "##,##0.000")
+            TextBox424.Text = Format(meter, "##,##0.000")
+            TextBox431.Text = Format(km, "##,##0.000")
+        End If
+        '
+        ' foot
+        '
+        If RadioButton90.Checked = True Then
+            ft = Length
+            inch = ft * 12
+            yd = ft / 3
+            mile = ft / 5280
+            meter = ft * 0.3048
+            mm = meter * 1000
+            cm = meter * 100
+            km = meter / 1000
+            TextBox429.Text = Format(inch, "##,##0.000")
+            TextBox428.Text = Format(ft, "##,##0.000")
+            TextBox425.Text = Format(yd, "##,##0.000")
+            TextBox432.Text = Format(mile, "##,##0.000")
+            TextBox427.Text = Format(mm, "##,##0.000")
+            TextBox426.Text = Format(cm, "##,##0.000")
+            TextBox424.Text = Format(meter, "##,##0.000")
+            TextBox431.Text = Format(km, "##,##0.000")
+        End If
+        '
+        ' yard
+        '
+        If RadioButton89.Checked = True Then
+            ft = Length * 3
+            inch = ft * 12
+            yd = ft / 3
+            mile = ft / 5280
+            meter = ft * 0.3048
+            mm = meter * 1000
+            cm = meter * 100
+            km = meter / 1000
+            TextBox429.Text = Format(inch, "##,##0.000")
+            TextBox428.Text = Format(ft, "##,##0.000")
+            TextBox425.Text = Format(yd, "##,##0.000")
+            TextBox432.Text = Format(mile, "##,##0.000")
+            TextBox427.Text = Format(mm, "##,##0.000")
+            TextBox426.Text = Format(cm, "##,##0.000")
+            TextBox424.Text = Format(meter, "##,##0.000")
+            TextBox431.Text = Format(km, "##,##0.000")
+        End If
+        '
+        ' mile
+        '
+        If RadioButton88.Checked = True Then
+            ft = Length * 5280
+            inch = ft * 12
+            yd = ft / 3
+            mile = ft / 5280
+            meter = ft * 0.3048
+            mm = meter * 1000
+            cm = meter * 100
+            km = meter / 1000
+            TextBox429.Text = Format(inch, "##,##0.000")
+            TextBox428.Text = Format(ft, "##,##0.000")
+            TextBox425.Text = Format(yd, "##,##0.000")
+            TextBox432.Text = Format(mile, "##,##0.000")
+            TextBox427.Text = Format(mm, "##,##0.000")
+            TextBox426.Text = Format(cm, "##,##0.000")
+            TextBox424.Text = Format(meter, "##,##0.000")
+            TextBox431.Text = Format(km, "##,##0.000")
+        End If
+        '
+        ' millimeter
+        '
+        If RadioButton87.Checked = True Then
+            ft = Length / 1000 / 0.3048
+            inch = ft * 12
+            yd = ft / 3
+            mile = ft / 5280
+            meter = ft * 0.3048
+            mm = meter * 1000
+            cm = meter * 100
+            km = meter / 1000
+            TextBox429.Text = Format(inch, "##,##0.000")
+            TextBox428.Text = Format(ft, "##,##0.000")
+            TextBox425.Text = Format(yd, "##,##0.000")
+            TextBox432.Text = Format(mile, "##,##0.000")
+            TextBox427.Text = Format(mm, "##,##0.000")
+            TextBox426.Text = Format(cm, "##,##0.000")
+            TextBox424.Text = Format(meter, "##,##0.000")
+            TextBox431.Text = Format(km, "##,##0.000")
+        End If
+        '
+        ' centimeter
+        '
+        If RadioButton86.Checked = True Then
+            ft = Length / 100 / 0.3048
+            inch = ft * 12
+            yd = ft / 3
+            mile = ft / 5280
+            meter = ft * 0.3048
+            mm = meter * 1000
+            cm = meter * 100
+            km = meter / 1000
+            TextBox429.Text = Format(inch, "##,##0.000")
+            TextBox428.Text = Format(ft, "##,##0.000")
+            TextBox425.Text = Format(yd, "##,##0.000")
+            TextBox432.Text = Format(mile, "##,##0.000")
+            TextBox427.Text = Format(mm, "##,##0.000")
+            TextBox426.Text = Format(cm, "##,##0.000")
+            TextBox424.Text = Format(meter, "##,##0.000")
+            TextBox431.Text = Format(km, "##,##0.000")
+        End If
+        '
+        ' meter
+        '
+        If RadioButton93.Checked = True Then
+            ft = Length / 0.3048
+            inch = ft * 12
+            yd = ft / 3
+            mile = ft / 5280
+            meter = ft * 0.3048
+            mm = meter * 1000
+            cm = meter * 100
+            km = meter / 1000
+            TextBox429.Text = Format(inch, "##,##0.000")
+            TextBox428.Text = Format(ft, "##,##0.000")
+            TextBox425.Text = Format(yd, "##,##0.000")
+            TextBox432.Text = Format(mile, "##,##0.000")
+            TextBox427.Text = Format(mm, "##,##0.000")
+            TextBox426.Text = Format(cm, "##,##0.000")
+            TextBox424.Text = Format(meter, "##,##0.000")
+            TextBox431.Text = Format(km, "##,##0.000")
+        End If
+        '
+        ' kilometer
+        '
+        If RadioButton92.Checked = True Then
+            ft = Length * 1000 / 0.3048
+            inch = ft * 12
+            yd = ft / 3
+            mile = ft / 5280
+            meter = ft * 0.3048
+            mm = meter * 1000
+            cm = meter * 100
+            km = meter / 1000
+            TextBox429.Text = Format(inch, "##,##0.000")
+            TextBox428.Text = Format(ft, "##,##0.000")
+            TextBox425.Text = Format(yd, "##,##0.000")
+            TextBox432.Text = Format(mile, "##,##0.000")
+            TextBox427.Text = Format(mm, "##,##0.000")
+            TextBox426.Text = Format(cm, "##,##0.000")
+            TextBox424.Text = Format(meter, "##,##0.000")
+            TextBox431.Text = Format(km, "##,##0.000")
+        End If
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Every branch first turns the input into square feet (1 acre = 43,560 ft2, 1 mi2 = 640 acres)
+    ''' and derives the other units from that.
+    ''' </summary>
+    Private Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button47.Click
+        '
+        ' Area Conversions
+        '
+        If TextBox441.Text = "" Then
+            MessageBox.Show("Please enter an Area value.", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            TextBox441.Focus()
+            Exit Sub
+        End If
+        Area = CDbl(TextBox441.Text)
+        '
+        ' sq inch
+        '
+        If RadioButton101.Checked = True Then
+            sqft = Area / 144
+            sqin = sqft * 144
+            acre = sqft / 43560
+            sqmi = acre / 640
+            sqm = sqft * (0.3048 * 0.3048)
+            sqcm = sqm * 10000
+            ha = sqm / 10000
+            sqkm = sqm / 1000000
+            TextBox440.Text = Format(sqin, "##,##0.000")
+            TextBox439.Text = Format(sqft, "##,##0.000")
+            TextBox436.Text = Format(acre, "##,##0.000")
+            TextBox434.Text = Format(sqmi, "##,##0.000")
+            TextBox438.Text = Format(sqcm, "##,##0.000")
+            TextBox437.Text = Format(sqm, "##,##0.000")
+            TextBox435.Text = Format(ha, "##,##0.000")
+            TextBox433.Text = Format(sqkm, "##,##0.000")
+        End If
+        '
+        ' sq foot
+        '
+        If RadioButton100.Checked = True Then
+            sqft = Area
+            sqin = sqft * 144
+            acre = sqft / 43560
+            sqmi = acre / 640
+            sqm = sqft * (0.3048 * 0.3048)
+            sqcm = sqm * 10000
+            ha = sqm / 10000
+            sqkm = sqm / 1000000
+            TextBox440.Text = Format(sqin, "##,##0.000")
+            TextBox439.Text = Format(sqft, "##,##0.000")
+            TextBox436.Text = Format(acre, "##,##0.000")
+            TextBox434.Text = Format(sqmi, "##,##0.000")
+            TextBox438.Text = Format(sqcm, "##,##0.000")
+            TextBox437.Text = Format(sqm, "##,##0.000")
+            TextBox435.Text = Format(ha, "##,##0.000")
+            TextBox433.Text = Format(sqkm, "##,##0.000")
+        End If
+        '
+        ' acre
+        '
+        If RadioButton99.Checked = True Then
+            sqft = Area * 43560
+            sqin = sqft * 144
+            acre = sqft / 43560
+            sqmi = acre / 640
+            sqm = sqft * (0.3048 * 0.3048)
+            sqcm = sqm * 10000
+            ha = sqm / 10000
+            sqkm = sqm / 1000000
+            TextBox440.Text = Format(sqin, "##,##0.000")
+            TextBox439.Text = Format(sqft, "##,##0.000")
+            TextBox436.Text = Format(acre, "##,##0.000")
+            TextBox434.Text = Format(sqmi, "##,##0.000")
+            TextBox438.Text = Format(sqcm, "##,##0.000")
+            TextBox437.Text = Format(sqm, "##,##0.000")
+            TextBox435.Text = Format(ha, "##,##0.000")
+            TextBox433.Text = Format(sqkm, "##,##0.000")
+        End If
+        '
+        ' sq mile
+        '
+        If RadioButton98.Checked = True Then
+            sqft = Area * 640 * 43560
+            sqin = sqft * 144
+            acre = sqft / 43560
+            sqmi = acre / 640
+            sqm = sqft * (0.3048 * 0.3048)
+            sqcm = sqm * 10000
+            ha = sqm / 10000
+            sqkm = sqm / 1000000
+            TextBox440.Text = Format(sqin, "##,##0.000")
+            TextBox439.Text = Format(sqft, "##,##0.000")
+            TextBox436.Text = Format(acre, "##,##0.000")
+            TextBox434.Text = Format(sqmi, "##,##0.000")
+            TextBox438.Text = Format(sqcm, "##,##0.000")
+            TextBox437.Text = Format(sqm, "##,##0.000")
+            TextBox435.Text = Format(ha, "##,##0.000")
+            TextBox433.Text = Format(sqkm, "##,##0.000")
+        End If
+        '
+        ' sq centimeter
+        '
+        If RadioButton97.Checked = True Then
+            sqft = Area / 10000 / (0.3048 * 0.3048)
+            sqin = sqft * 144
+            acre = sqft / 43560
+            sqmi = acre / 640
+            sqm = sqft * (0.3048 * 0.3048)
+            sqcm = sqm * 10000
+            ha = sqm / 10000
+            sqkm = sqm / 1000000
+            TextBox440.Text = Format(sqin, "##,##0.000")
+            TextBox439.Text = Format(sqft, "##,##0.000")
+            TextBox436.Text = Format(acre, "##,##0.000")
+            TextBox434.Text = Format(sqmi, "##,##0.000")
+            TextBox438.Text = Format(sqcm, "##,##0.000")
+            TextBox437.Text = Format(sqm, "##,##0.000")
+            TextBox435.Text = Format(ha, "##,##0.000")
+            TextBox433.Text = Format(sqkm, "##,##0.000")
+        End If
+        '
+        ' sq meter
+        '
+        If RadioButton96.Checked = True Then
+            sqft = Area / (0.3048 * 0.3048)
+            sqin = sqft * 144
+            acre = sqft / 43560
+            sqmi = acre / 640
+            sqm = sqft * (0.3048 * 0.3048)
+            sqcm = sqm * 10000
+            ha = sqm / 10000
+            sqkm = sqm / 1000000
+            TextBox440.Text = Format(sqin, "##,##0.000")
+            TextBox439.Text = Format(sqft, "##,##0.000")
+            TextBox436.Text = Format(acre, "##,##0.000")
+            TextBox434.Text = Format(sqmi, "##,##0.000")
+            TextBox438.Text = Format(sqcm, "##,##0.000")
+            TextBox437.Text = Format(sqm, "##,##0.000")
+            TextBox435.Text = Format(ha, "##,##0.000")
+            TextBox433.Text = Format(sqkm, "##,##0.000")
+        End If
+        '
+        ' hectare
+        '
+        If RadioButton95.Checked = True Then
+            sqft = Area * 10000 / (0.3048 * 0.3048)
+            sqin = sqft * 144
+            acre = sqft / 43560
+            sqmi = acre / 640
+            sqm = sqft * (0.3048 * 0.3048)
+            sqcm = sqm * 10000
+            ha = sqm / 10000
+            sqkm = sqm / 1000000
+            TextBox440.Text = Format(sqin, "##,##0.000")
+            TextBox439.Text = Format(sqft, "##,##0.000")
+            TextBox436.Text = Format(acre, "##,##0.000")
+            TextBox434.Text = Format(sqmi, "##,##0.000")
+            TextBox438.Text = Format(sqcm, "##,##0.000")
+            TextBox437.Text = Format(sqm, "##,##0.000")
+            TextBox435.Text = Format(ha, "##,##0.000")
+            TextBox433.Text = Format(sqkm, "##,##0.000")
+        End If
+        '
+        ' sq kilometer
+        '
+        If RadioButton94.Checked = True Then
+            sqft = Area * 1000000 / (0.3048 * 0.3048)
+            sqin = sqft * 144
+            acre = sqft / 43560
+            sqmi = acre / 640
+            sqm = sqft * (0.3048 * 0.3048)
+            sqcm = sqm * 10000
+            ha = sqm / 10000
+            sqkm = sqm / 1000000
+            TextBox440.Text = Format(sqin, "##,##0.000")
+            TextBox439.Text = Format(sqft, "##,##0.000")
+            TextBox436.Text = Format(acre, "##,##0.000")
+            TextBox434.Text = Format(sqmi, "##,##0.000")
+            TextBox438.Text = Format(sqcm, "##,##0.000")
+            TextBox437.Text = Format(sqm, "##,##0.000")
+            TextBox435.Text = Format(ha, "##,##0.000")
+            TextBox433.Text = Format(sqkm, "##,##0.000")
+        End If
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Empties the area input and its eight results.
     ''' </summary>
     Private Sub Button54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button54.Click
         TextBox441.Text = ""
