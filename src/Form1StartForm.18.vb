@@ -672,7 +672,7 @@ Partial Public Class Form1StartForm
         TextBox67.Text = "Nitrogen, tonnage"
 
         If RadioButton8.Checked = True Then
-            tonsD = quant * 24 * 0.0764525993883792 * 0.00045351473922902497
+            tonsD = quant * 24 * 0.07246376811594203 * 0.00045351473922902497
             TextBox70.Text = Format(tonsD, "##,#0.000") & " tons"
             SCFD = quant * 24
             TextBox69.Text = Format(SCFD, "##,#0.000") & " SCF"

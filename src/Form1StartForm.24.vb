@@ -261,7 +261,6 @@ Partial Public Class Form1StartForm
         TextBox369.Text = ""
         TextBox370.Text = ""
         TextBox361.Text = ""
-        TextBox362.Text = ""
     End Sub
 
     Private Sub Label155_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label155.Click

@@ -118,7 +118,7 @@ Partial Public Class Form1StartForm
         End If
 
         If RadioButton171.Checked = True Then
-            BTUhRef = Refrig * 56.86664771111743
+            BTUhRef = Refrig * 3411.998862667046
             ' 0.2843332385555872 is the reciprocal of the 3.517 kW-per-ton factor used elsewhere,
             ' so a kW to tons to kW round trip returns the input.
             TonsRef = Refrig * 0.2843332385555872

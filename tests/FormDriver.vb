@@ -25,6 +25,12 @@ Module FormDriver
         Raise(target, "OnClick")
     End Sub
 
+    ''' <summary>Moves the slider as a user would: its value, then its Scroll event.</summary>
+    Public Sub Slide(ByVal bar As TrackBar, ByVal value As Integer)
+        bar.Value = value
+        Raise(bar, "OnScroll")
+    End Sub
+
     Public Function CallPrivate(ByVal target As Object, ByVal name As String, ParamArray args() As Object) As Object
         Return target.GetType().GetMethod(name, Hidden).Invoke(target, args)
     End Function
