@@ -76,6 +76,10 @@ Partial Public Class Form1StartForm
     Dim Volume2b As Double
     Dim Volume2c As Double
     Dim Volume2d As Double
+    Dim yocto As Double
+    Dim yotta As Double
+    Dim zepto As Double
+    Dim zetta As Double
 
 
     ''' <summary>
@@ -210,7 +214,7 @@ Partial Public Class Form1StartForm
     End Sub
 
     ''' <summary>
-    ''' Expresses one base-unit number in eight larger and eight smaller SI prefixes.
+    ''' Expresses one base-unit number in ten larger and ten smaller SI prefixes.
     ''' </summary>
     Private Sub Button64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button64.Click
         'check for a number to be inputted
@@ -231,6 +235,8 @@ Partial Public Class Form1StartForm
         tera = SInumber * 10.0 ^ -12
         peta = SInumber * 10.0 ^ -15
         exa = SInumber * 10.0 ^ -18
+        zetta = SInumber * 10.0 ^ -21
+        yotta = SInumber * 10.0 ^ -24
         deci = SInumber * 10.0 ^ 1
         centi = SInumber * 10.0 ^ 2
         milli = SInumber * 10.0 ^ 3
@@ -239,6 +245,8 @@ Partial Public Class Form1StartForm
         pico = SInumber * 10.0 ^ 12
         femto = SInumber * 10.0 ^ 15
         atto = SInumber * 10.0 ^ 18
+        zepto = SInumber * 10.0 ^ 21
+        yocto = SInumber * 10.0 ^ 24
         ' Nineteen decimal places go beyond the 15 to 17 significant digits a Double holds, so the
         ' trailing digits of very small results carry no meaning.
         TextBox478.Text = Format(deca, "##,##0.0000000000000000000")
@@ -249,6 +257,8 @@ Partial Public Class Form1StartForm
         TextBox484.Text = Format(tera, "##,##0.0000000000000000000")
         TextBox483.Text = Format(peta, "##,##0.0000000000000000000")
         TextBox482.Text = Format(exa, "##,##0.0000000000000000000")
+        TextBox487.Text = Format(zetta, "##,##0.0000000000000000000")
+        TextBox486.Text = Format(yotta, "##,##0.0000000000000000000")
         TextBox497.Text = Format(deci, "##,##0.0000000000000000000")
         TextBox496.Text = Format(centi, "##,##0.0000000000000000000")
         TextBox495.Text = Format(milli, "##,##0.0000000000000000000")
@@ -257,6 +267,8 @@ Partial Public Class Form1StartForm
         TextBox492.Text = Format(pico, "##,##0.0000000000000000000")
         TextBox491.Text = Format(femto, "##,##0.0000000000000000000")
         TextBox490.Text = Format(atto, "##,##0.0000000000000000000")
+        TextBox489.Text = Format(zepto, "##,##0.0000000000000000000")
+        TextBox488.Text = Format(yocto, "##,##0.0000000000000000000")
     End Sub
 
     Private Sub Button66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button66.Click

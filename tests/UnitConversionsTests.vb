@@ -138,6 +138,8 @@ Public Class UnitConversionsTests
             Click(form.Button64)
             Assert.Equal("0.5000000000000000000", form.TextBox478.Text)
             Assert.Equal("5,000.0000000000000000000", form.TextBox495.Text)
+            Assert.Equal("0.0000000000000000000", form.TextBox487.Text)
+            Assert.Equal("5,000,000,000,000,000,000,000.0000000000000000000", form.TextBox489.Text)
         End Using
     End Sub
 
