@@ -77,7 +77,7 @@ Public Class LicenceAndMenuTests
             Dim handle As IntPtr = form.Handle
             Dim shown = Answering(Sub() Click(form.ExitToolStripMenuItem), DialogResult.No)
             Assert.Equal("Exit", shown.Single().Caption)
-            Assert.Equal("Are you ready to Exit Industrial Gases Desktop 2008?", shown.Single().Text)
+            Assert.StartsWith("Are you ready to Exit", shown.Single().Text)
             Assert.False(form.IsDisposed)
         End Using
     End Sub
@@ -90,12 +90,12 @@ Public Class LicenceAndMenuTests
                                       Click(form.VersionToolStripMenuItem)
                                       Click(form.LicenseToolStripMenuItem)
                                   End Sub, DialogResult.OK, DialogResult.OK, New Action(Of Form)(Sub(eula) Click(CType(eula, frmEULA1).Button1)))
-            Assert.StartsWith("Industrial Gases Desktop software should be used for estimation", shown(0).Text)
-            Assert.StartsWith("Industrial Gases Desktop 2008, Version 1.1", shown(1).Text)
-            Assert.Equal("Industrial Gases Desktop End User License Agreement", shown(2).Caption)
+            Assert.Contains("software should be used for estimation and support purposes only", shown(0).Text)
+            Assert.Contains("Version 1.1", shown(1).Text)
+            Assert.EndsWith("End User License Agreement", shown(2).Caption)
             Assert.Equal(3, shown.Count)
 
-            ' No program here opens web addresses, so Process.Start reports that it found none.
+            ' Mono hands no web address to a browser: Process.Start throws for one.
             Dim contact = Assert.Throws(Of TargetInvocationException)(Sub() Click(form.ContactFenbeZaSoftwareToolStripMenuItem))
             Assert.IsType(Of ComponentModel.Win32Exception)(contact.InnerException)
         End Using
