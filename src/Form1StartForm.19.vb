@@ -28,13 +28,13 @@ Partial Public Class Form1StartForm
 
     ''' <summary>
     ''' Converts a hydrogen rate into daily tons, SCF and Nm3. The SCF and Nm3 options take an
-    ''' hourly figure and multiply by 24; the tons option takes a daily figure as it is. Only an
-    ''' empty box is caught. Other text goes through implicit conversion to Double, so it must be
-    ''' numeric in the current culture. If none of the three options is checked, only the caption in
+    ''' hourly figure and multiply by 24; the tons option takes a daily figure as it is. Text that
+    ''' is empty or not numeric in the current culture is caught before the implicit conversion to
+    ''' Double. If none of the three options is checked, only the caption in
     ''' TextBox67 changes.
     ''' </summary>
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click   'Convert qty units Button
-        If Me.TextBox68.Text = "" Then                  'quantity text box
+        If Not IsNumeric(Me.TextBox68.Text) Then                  'quantity text box
 
             MessageBox.Show("Please enter a numeric Quantity value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Me.TextBox68.Focus()                        'focus on the quantity text box
@@ -157,14 +157,14 @@ Partial Public Class Form1StartForm
     ''' none of the radio buttons is checked, those boxes keep their previous figures.
     ''' </summary>
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click             'Ox conversion button Button
-        If Me.TextBox111.Text = "" Then                  'price text box
+        If Not IsNumeric(Me.TextBox111.Text) Then                  'price text box
 
             MessageBox.Show("Please enter a numeric Price value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Me.TextBox111.Focus()                        'focus on the price text box
 
         Else                                                     'if price is to be converted
 
-            ' Only an empty box is caught; other text must convert implicitly to Double.
+            ' Only numeric text reaches here; it converts implicitly to Double.
             price = Me.TextBox111.Text                   'the amount entered into the price textbox
             Me.TextBox112.Text = "Oxygen pricing"      'dispay in this text box
             ' Here price is read as dollars per CCF (100 SCF). * 0.01 gives dollars per SCF, then
@@ -403,7 +403,7 @@ Partial Public Class Form1StartForm
     ''' belong to.
     ''' </summary>
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
-        If Me.TextBox111.Text = "" Then                  'price text box
+        If Not IsNumeric(Me.TextBox111.Text) Then                  'price text box
 
             MessageBox.Show("Please enter a numeric Price value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Me.TextBox111.Focus()                        'focus on the price text box
