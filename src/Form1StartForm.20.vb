@@ -4,17 +4,16 @@ Partial Public Class Form1StartForm
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         ' Argon pricing
 
-        If TextBox111.Text = "" Then
+        If Not IsNumeric(TextBox111.Text) Then
             MessageBox.Show("Please enter a numeric Price value", "Number needed", _
             MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox111.Focus()
-            ' Nothing is recalculated on empty input. The result boxes and TextBox112 keep
-            ' whatever the previous click left there.
+            ' Nothing is recalculated on empty or non-numeric input. The result boxes and
+            ' TextBox112 keep whatever the previous click left there.
             Exit Sub
         End If
-        ' Only empty text is rejected above. Text such as a space or letters reaches CDbl, which
-        ' raises an InvalidCastException. CDbl also parses using the current culture's decimal
-        ' separator.
+        ' Text that is not numeric, such as a space or letters, is rejected above before CDbl.
+        ' CDbl also parses using the current culture's decimal separator.
         price = CDbl(TextBox111.Text)
         TextBox112.Text = "Argon pricing"
         ' The input currency follows the selected unit. With RadioButton10 (CCF), 12 (lb) or 11
@@ -188,7 +187,7 @@ Partial Public Class Form1StartForm
 
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         ' Hydrogen pricing
-        If TextBox111.Text = "" Then
+        If Not IsNumeric(TextBox111.Text) Then
             MessageBox.Show("Please enter a numeric Price value", "Number needed", _
             MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox111.Focus()
@@ -344,7 +343,7 @@ Partial Public Class Form1StartForm
 
     Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         ' Helium pricing
-        If TextBox111.Text = "" Then
+        If Not IsNumeric(TextBox111.Text) Then
             MessageBox.Show("Please enter a numeric Price value", "Number needed", _
             MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox111.Focus()
@@ -496,7 +495,7 @@ Partial Public Class Form1StartForm
 
     Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         ' Carbon Dioxide pricing
-        If TextBox111.Text = "" Then
+        If Not IsNumeric(TextBox111.Text) Then
             MessageBox.Show("Please enter a numeric Price value", "Number needed", _
             MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox111.Focus()
