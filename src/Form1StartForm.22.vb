@@ -26,13 +26,13 @@ Partial Public Class Form1StartForm
     ''' </summary>
     Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
         'enter cost per unit convert to USD (dollars)
-        If TextBox111.Text = "" Then
+        If TextBox111.Text = "" OrElse Not IsNumeric(TextBox111.Text) Then
             MessageBox.Show("Please enter a numeric Price value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox111.Focus()
             Exit Sub
         End If
-        ' Only an empty box is rejected above; spaces or non-numeric text reach this assignment
-        ' unchecked. price and the result fields belong to the form, so they keep their values
+        ' An empty box or non-numeric text is rejected above. price and the result fields
+        ' belong to the form, so they keep their values
         ' after the click.
         price = TextBox111.Text
         TextBox112.Text = "Ammonia (Dis.) pricing"
@@ -73,7 +73,7 @@ Partial Public Class Form1StartForm
             TextBox118.Text = Format(euroTon, "##,#0.00")
             dollarKg = (price * 0.01) * 98.71668311944718
             TextBox256.Text = Format(dollarKg, "##,#0.000")
-            euroLb = (price * (1 / exrate) * 0.01) * 44.642857142857146
+            euroLb = (price * (1 / exrate) * 0.01) * 44.7654
             TextBox255.Text = Format(euroLb, "##,#0.000")
         End If
         'pound
@@ -251,7 +251,7 @@ Partial Public Class Form1StartForm
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         'Non HVO apply index calculations to the user input base price via user input index percent increase
         'enter base price
-        If TextBox72.Text = "" Then
+        If TextBox72.Text = "" OrElse Not IsNumeric(TextBox72.Text) Then
             MessageBox.Show("Please enter a numeric Base Price value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox72.Focus()
             Exit Sub
@@ -270,7 +270,7 @@ Partial Public Class Form1StartForm
         If RadioButton19.Checked = True Then
             TextBox251.Text = "Oxygen, E/ton"
         End If
-        ' Only an empty box is rejected above; other text reaches this assignment unchecked.
+        ' An empty box or non-numeric text is rejected above.
         baseprice = TextBox72.Text
 
         'increase percent
@@ -318,7 +318,7 @@ Partial Public Class Form1StartForm
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         'Non HVO apply index calculations to the user input base price via user input index percent increase
         'enter base price
-        If TextBox72.Text = "" Then
+        If TextBox72.Text = "" OrElse Not IsNumeric(TextBox72.Text) Then
             MessageBox.Show("Please enter a numeric Base Price value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox72.Focus()
             Exit Sub
@@ -375,7 +375,7 @@ Partial Public Class Form1StartForm
     Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
         'Non HVO apply index calculations to the user input base price via user input index percent increase
         'enter base price
-        If TextBox72.Text = "" Then
+        If TextBox72.Text = "" OrElse Not IsNumeric(TextBox72.Text) Then
             MessageBox.Show("Please enter a numeric Base Price value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox72.Focus()
             Exit Sub
@@ -432,7 +432,7 @@ Partial Public Class Form1StartForm
     Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         'Non HVO apply index calculations to the user input base price via user input index percent increase
         'enter base price
-        If TextBox72.Text = "" Then
+        If TextBox72.Text = "" OrElse Not IsNumeric(TextBox72.Text) Then
             MessageBox.Show("Please enter a numeric Base Price value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox72.Focus()
             Exit Sub
@@ -489,7 +489,7 @@ Partial Public Class Form1StartForm
     Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
         'Non HVO apply index calculations to the user input base price via user input index percent increase
         'enter base price
-        If TextBox72.Text = "" Then
+        If TextBox72.Text = "" OrElse Not IsNumeric(TextBox72.Text) Then
             MessageBox.Show("Please enter a numeric Base Price value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox72.Focus()
             Exit Sub
