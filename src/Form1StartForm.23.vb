@@ -17,9 +17,8 @@ Partial Public Class Form1StartForm
         Dim baseprice, index1, index2, index3, index4 As Double
         Dim increase1, increase2, increase3, increase4 As Double
 
-        ' Only an empty box is caught here. Text that is not a number still reaches CDbl below,
-        ' which throws InvalidCastException.
-        If TextBox72.Text = "" Then
+        ' An empty box or text that is not a number is caught here, before CDbl below.
+        If Not IsNumeric(TextBox72.Text) Then
             MessageBox.Show("Please enter a numeric Base Price value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TextBox72.Focus()
             Exit Sub
@@ -97,7 +96,7 @@ Partial Public Class Form1StartForm
         Dim baseprice, index1, index2, index3, index4 As Double
         Dim increase1, increase2, increase3, increase4 As Double
 
-        If TextBox72.Text = "" Then
+        If Not IsNumeric(TextBox72.Text) Then
             MessageBox.Show("Please enter a numeric Base Price value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TextBox72.Focus()
             Exit Sub
@@ -162,7 +161,7 @@ Partial Public Class Form1StartForm
         Dim baseprice, index1, index2, index3, index4 As Double
         Dim increase1, increase2, increase3, increase4 As Double
 
-        If TextBox72.Text = "" Then
+        If Not IsNumeric(TextBox72.Text) Then
             MessageBox.Show("Please enter a numeric Base Price value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TextBox72.Focus()
             Exit Sub
@@ -226,7 +225,7 @@ Partial Public Class Form1StartForm
         Dim baseprice, index1, index2, index3, index4 As Double
         Dim increase1, increase2, increase3, increase4 As Double
 
-        If TextBox72.Text = "" Then
+        If Not IsNumeric(TextBox72.Text) Then
             MessageBox.Show("Please enter a numeric Base Price value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TextBox72.Focus()
             Exit Sub
@@ -311,22 +310,22 @@ Partial Public Class Form1StartForm
         'The equation is nRT = PV where n = moles, R= gas constant, T = absolute temp in Kelvin, P = absolute press in pascals and V = volume in m3
 
         Dim nMax, nMin, T1, T2, T3, T5, R, Volume, Volume2, MinPress, MaxPress, TempK, SCFtot, Nm3tot, SCFuse, Nm3use, SCFmin, Nm3min As Double
-        If TextBox257.Text = "" Then
+        If Not IsNumeric(TextBox257.Text) Then
             MessageBox.Show("Please enter a Water Volume value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TextBox257.Focus()
             Exit Sub
         End If
-        If TextBox258.Text = "" Then
+        If Not IsNumeric(TextBox258.Text) Then
             MessageBox.Show("Please enter a Maximum Tank Pressure", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TextBox258.Focus()
             Exit Sub
         End If
-        If TextBox259.Text = "" Then
+        If Not IsNumeric(TextBox259.Text) Then
             MessageBox.Show("Please enter a Minimum Tank Pressure", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TextBox259.Focus()
             Exit Sub
         End If
-        If TextBox260.Text = "" Then
+        If Not IsNumeric(TextBox260.Text) Then
             MessageBox.Show("Please enter an Ambient Temperature", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TextBox260.Focus()
             Exit Sub
@@ -384,9 +383,9 @@ Partial Public Class Form1StartForm
         ' (8.314 × 293.2) ≈ 410.2 mol.
         nMax = (Volume * MaxPress) / (R * TempK)
 
-        ' The volume is scaled from 273.2 K to the ambient temperature. For example, 1 m3 at 293.2
-        ' K becomes about 1.0732.
-        Volume2 = Volume / 273.2 * TempK        'the tank volume is temperature adjusted (ie larger in volume when hot)
+        ' The volume is scaled from the ambient temperature to 273.2 K. For example, 1 m3 at 293.2
+        ' K becomes about 0.9318.
+        Volume2 = Volume * 273.2 / TempK        'the tank volume is temperature adjusted (ie smaller at standard when hot)
         ' The factors 2 × 0.423 (SCF) and 2 × 0.01113 (Nm3) are reused unchanged for nMin below.
         ' Keep both pairs identical so that usable = total − minimum stays consistent.
         SCFtot = nMax * 2 * 0.423

@@ -11,8 +11,8 @@ Public Class StorageTests
             form.RadioButton25.Checked = True
             form.RadioButton28.Checked = True
             Click(form.Button36)
-            Assert.Equal("384.95 SCF", form.TextBox261.Text)
-            Assert.Equal("10.20 Nm3", form.TextBox262.Text)
+            Assert.Equal("379.95 SCF", form.TextBox261.Text)
+            Assert.Equal("10.06 Nm3", form.TextBox262.Text)
             Assert.Equal("312.35 SCF", form.TextBox264.Text)
             Assert.Equal("8.22 Nm3", form.TextBox265.Text)
 
