@@ -43,9 +43,14 @@ Partial Public Class Form1StartForm
 
     Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
 
-        If TextBox361.Text = "" Then
+        If Not IsNumeric(TextBox361.Text) Then
             MessageBox.Show("Please enter an Average Hourly Flow Rate", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TextBox361.Focus()
+            Exit Sub
+        End If
+        If Not IsNumeric(TextBox362.Text) Then
+            MessageBox.Show("Please enter an Evaporation Rate", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            TextBox362.Focus()
             Exit Sub
         End If
         EvapRate = TextBox362.Text
@@ -448,7 +453,7 @@ Partial Public Class Form1StartForm
     End Sub
 
     Private Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button42.Click
-        If TextBox277.Text = "" Then
+        If Not IsNumeric(TextBox277.Text) Then
             MessageBox.Show("Please enter a Pressure number.", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TextBox277.Focus()
             Exit Sub
@@ -571,7 +576,7 @@ Partial Public Class Form1StartForm
     End Sub
 
     Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
-        If TextBox411.Text = "" Then
+        If Not IsNumeric(TextBox411.Text) Then
 
             MessageBox.Show("Please enter a Temperature number.", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TextBox411.Focus()
@@ -642,7 +647,7 @@ Partial Public Class Form1StartForm
 
     Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button44.Click
 
-        If TextBox416.Text = "" Then
+        If Not IsNumeric(TextBox416.Text) Then
 
             MessageBox.Show("Please enter a Volume number.", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TextBox416.Focus()
