@@ -88,9 +88,9 @@ Partial Public Class Form1StartForm
     ''' </summary>
     Private Sub Button63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button63.Click
         'check for a number to be inputted
-        If TextBox476.Text = "" Then
-            ' Focus goes back to the empty box so the value can be typed straight away, and Exit
-            ' Sub stops before CDbl meets the empty string.
+        If Not IsNumeric(TextBox476.Text) Then
+            ' Focus goes back to the box so the value can be typed straight away, and Exit Sub
+            ' stops before CDbl meets text that is empty or not a number.
             MessageBox.Show("Please enter a Flow Rate value.", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox476.Focus()
             Exit Sub
@@ -218,7 +218,7 @@ Partial Public Class Form1StartForm
     ''' </summary>
     Private Sub Button64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button64.Click
         'check for a number to be inputted
-        If TextBox477.Text = "" Then
+        If Not IsNumeric(TextBox477.Text) Then
             MessageBox.Show("Please enter a Number value.", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox477.Focus()
             Exit Sub
@@ -298,17 +298,17 @@ Partial Public Class Form1StartForm
 
     Private Sub Button67_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button67.Click
         'check for a number to be inputted
-        If TextBox498.Text = "" Then
+        If Not IsNumeric(TextBox498.Text) Then
             MessageBox.Show("Please enter a Starting Gas Volume value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox498.Focus()
             Exit Sub
         End If
-        If TextBox499.Text = "" Then
+        If Not IsNumeric(TextBox499.Text) Then
             MessageBox.Show("Please enter a Starting Gas Temperature value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox499.Focus()
             Exit Sub
         End If
-        If TextBox500.Text = "" Then
+        If Not IsNumeric(TextBox500.Text) Then
             MessageBox.Show("Please enter a Final Gas Temperature value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox500.Focus()
             Exit Sub
@@ -376,17 +376,17 @@ Partial Public Class Form1StartForm
 
     Private Sub Button68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button68.Click
         'check for a number to be inputted
-        If TextBox505.Text = "" Then
+        If Not IsNumeric(TextBox505.Text) Then
             MessageBox.Show("Please enter a Starting Gas Temperature value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox505.Focus()
             Exit Sub
         End If
-        If TextBox504.Text = "" Then
+        If Not IsNumeric(TextBox504.Text) Then
             MessageBox.Show("Please enter a Starting Gas Volume value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox504.Focus()
             Exit Sub
         End If
-        If TextBox503.Text = "" Then
+        If Not IsNumeric(TextBox503.Text) Then
             MessageBox.Show("Please enter a Final Gas Volume value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox503.Focus()
             Exit Sub
@@ -399,10 +399,10 @@ Partial Public Class Form1StartForm
             T1b = T1b * -1
         End If
         If RadioButton137.Checked Then
-            TempK1b = (5 / 9) * (T1b - 32) + 273.2
+            TempK1b = (5 / 9) * (T1b - 32) + 273.15
         End If
         If RadioButton136.Checked Then
-            TempK1b = T1b + 273.2
+            TempK1b = T1b + 273.15
         End If
         If RadioButton139.Checked Then      'Volume is in ft3
             Volume1b = V1b / 35.31
@@ -437,17 +437,17 @@ Partial Public Class Form1StartForm
 
     Private Sub Button74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button74.Click
         'check for a number to be inputted
-        If TextBox512.Text = "" Then
+        If Not IsNumeric(TextBox512.Text) Then
             MessageBox.Show("Please enter a Starting Gas Volume value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox512.Focus()
             Exit Sub
         End If
-        If TextBox511.Text = "" Then
+        If Not IsNumeric(TextBox511.Text) Then
             MessageBox.Show("Please enter a Starting Gas Pressure value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox511.Focus()
             Exit Sub
         End If
-        If TextBox510.Text = "" Then
+        If Not IsNumeric(TextBox510.Text) Then
             MessageBox.Show("Please enter a Final Gas Pressure value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox510.Focus()
             Exit Sub
@@ -496,17 +496,17 @@ Partial Public Class Form1StartForm
 
     Private Sub Button72_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button72.Click
         'check for a number to be inputted
-        If TextBox508.Text = "" Then
+        If Not IsNumeric(TextBox508.Text) Then
             MessageBox.Show("Please enter a Starting Gas Pressure value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox508.Focus()
             Exit Sub
         End If
-        If TextBox507.Text = "" Then
+        If Not IsNumeric(TextBox507.Text) Then
             MessageBox.Show("Please enter a Starting Gas Volume value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox507.Focus()
             Exit Sub
         End If
-        If TextBox506.Text = "" Then
+        If Not IsNumeric(TextBox506.Text) Then
             MessageBox.Show("Please enter a Final Gas Volume value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox506.Focus()
             Exit Sub
@@ -553,17 +553,17 @@ Partial Public Class Form1StartForm
 
     Private Sub Button78_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button78.Click
         'check for a number to be inputted
-        If TextBox520.Text = "" Then
+        If Not IsNumeric(TextBox520.Text) Then
             MessageBox.Show("Please enter a Starting Gas Temperature value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox520.Focus()
             Exit Sub
         End If
-        If TextBox519.Text = "" Then
+        If Not IsNumeric(TextBox519.Text) Then
             MessageBox.Show("Please enter a Starting Gas Pressure value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox519.Focus()
             Exit Sub
         End If
-        If TextBox518.Text = "" Then
+        If Not IsNumeric(TextBox518.Text) Then
             MessageBox.Show("Please enter a Final Gas Pressure value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox518.Focus()
             Exit Sub
@@ -576,10 +576,10 @@ Partial Public Class Form1StartForm
         P1e = CDbl(TextBox519.Text)
         P2e = CDbl(TextBox518.Text)
         If RadioButton155.Checked Then      'deg F
-            TempK1e = (5 / 9) * (T1e - 32) + 273.2
+            TempK1e = (5 / 9) * (T1e - 32) + 273.15
         End If
         If RadioButton154.Checked Then      'deg C
-            TempK1e = T1e + 273.2
+            TempK1e = T1e + 273.15
         End If
         If RadioButton153.Checked Then      'PSIA
             Press1e = P1e * 6895
@@ -613,17 +613,17 @@ Partial Public Class Form1StartForm
 
     Private Sub Button76_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button76.Click
         'check for a number to be inputted
-        If TextBox516.Text = "" Then
+        If Not IsNumeric(TextBox516.Text) Then
             MessageBox.Show("Please enter a Starting Gas Pressure value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox516.Focus()
             Exit Sub
         End If
-        If TextBox515.Text = "" Then
+        If Not IsNumeric(TextBox515.Text) Then
             MessageBox.Show("Please enter a Starting Gas Temperature value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox515.Focus()
             Exit Sub
         End If
-        If TextBox514.Text = "" Then
+        If Not IsNumeric(TextBox514.Text) Then
             MessageBox.Show("Please enter a Final Gas Temperature value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox514.Focus()
             Exit Sub

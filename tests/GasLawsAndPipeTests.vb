@@ -21,7 +21,7 @@ Public Class GasLawsAndPipeTests
             form.RadioButton136.Checked = True
             form.RadioButton138.Checked = True
             Click(form.Button68)
-            Assert.Equal("313.25 deg C", form.TextBox502.Text)
+            Assert.Equal("313.15 deg C", form.TextBox502.Text)
             Click(form.Button70)
             Assert.Equal("", form.TextBox502.Text)
         End Using
@@ -55,7 +55,7 @@ Public Class GasLawsAndPipeTests
             form.RadioButton154.Checked = True
             form.RadioButton152.Checked = True
             Click(form.Button78)
-            Assert.Equal("313.25 deg C", form.TextBox521.Text)
+            Assert.Equal("313.15 deg C", form.TextBox521.Text)
             Click(form.Button77)
             Assert.Equal("", form.TextBox521.Text)
 
