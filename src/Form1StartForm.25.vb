@@ -63,14 +63,13 @@ Partial Public Class Form1StartForm
         '
         ' Velocity Conversions
         '
-        If TextBox448.Text = "" Then
+        If Not IsNumeric(TextBox448.Text) Then
             MessageBox.Show("Please enter a Velocity rate.", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox448.Focus()
             Exit Sub
         End If
-        ' CDbl parses by the current culture's number rules. Only an exactly empty box gets the
-        ' prompt above. Text that is not a number, such as spaces or letters, passes that check
-        ' and raises an exception here.
+        ' CDbl parses by the current culture's number rules. Text that is empty or not a number,
+        ' such as spaces or letters, gets the prompt above.
         Velo = CDbl(TextBox448.Text)
         '
         ' fts
@@ -191,7 +190,7 @@ Partial Public Class Form1StartForm
         '
         ' Energy Conversions
         '
-        If TextBox455.Text = "" Then
+        If Not IsNumeric(TextBox455.Text) Then
             MessageBox.Show("Please enter an Energy value.", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox455.Focus()
             Exit Sub
@@ -317,7 +316,7 @@ Partial Public Class Form1StartForm
         '
         ' Power Conversions
         '
-        If TextBox462.Text = "" Then
+        If Not IsNumeric(TextBox462.Text) Then
             MessageBox.Show("Please enter a Power value.", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox462.Focus()
             Exit Sub
@@ -479,7 +478,7 @@ Partial Public Class Form1StartForm
         '
         ' Weight Conversions
         '
-        If TextBox423.Text = "" Then
+        If Not IsNumeric(TextBox423.Text) Then
             MessageBox.Show("Please enter a Weight value.", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox423.Focus()
             Exit Sub
@@ -599,7 +598,7 @@ Partial Public Class Form1StartForm
         '
         ' Length Conversions
         '
-        If TextBox430.Text = "" Then
+        If Not IsNumeric(TextBox430.Text) Then
             MessageBox.Show("Please enter a Length value.", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox430.Focus()
             Exit Sub
@@ -785,7 +784,7 @@ Partial Public Class Form1StartForm
         '
         ' Area Conversions
         '
-        If TextBox441.Text = "" Then
+        If Not IsNumeric(TextBox441.Text) Then
             MessageBox.Show("Please enter an Area value.", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox441.Focus()
             Exit Sub
@@ -1033,7 +1032,7 @@ Partial Public Class Form1StartForm
         '
         ' Density Conversions
         '
-        If TextBox126.Text = "" Then
+        If Not IsNumeric(TextBox126.Text) Then
             MessageBox.Show("Please enter a Density value.", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox126.Focus()
             Exit Sub

@@ -77,13 +77,13 @@ Partial Public Class Form1StartForm
 
     Private Sub Button90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button90.Click
 
-        If TextBox529.Text = "" Then
+        If Not IsNumeric(TextBox529.Text) Then
             MessageBox.Show("Please enter a Refrigeration Quantity value", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TextBox529.Focus()
             Exit Sub
         End If
 
-        ' Only an empty box is rejected. Any other text is assigned without further checks.
+        ' Text that is empty or not a number is rejected above.
         Refrig = TextBox529.Text
 
         ' Each unit option is a separate If. If no option is checked, the output boxes keep their
@@ -160,13 +160,13 @@ Partial Public Class Form1StartForm
 
     Private Sub Button92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button92.Click
 
-        If TextBox570.Text = "" Then
+        If Not IsNumeric(TextBox570.Text) Then
             MessageBox.Show("Please enter a Heat Quantity value to remove", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TextBox570.Focus()
             Exit Sub
         End If
 
-        If TextBox575.Text = "" Then
+        If Not IsNumeric(TextBox575.Text) Then
             MessageBox.Show("Please enter a Weight value to refrigerate", "Number needed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             TextBox575.Focus()
             Exit Sub
