@@ -22,6 +22,8 @@ Public Class GasLawsAndPipeTests
             form.RadioButton138.Checked = True
             Click(form.Button68)
             Assert.Equal("313.15 deg C", form.TextBox502.Text)
+            form.TextBox505.Text = "."
+            Assert.Equal("Number needed", Answering(Sub() Click(form.Button68)).Single().Caption)
             Click(form.Button70)
             Assert.Equal("", form.TextBox502.Text)
         End Using

@@ -51,6 +51,9 @@ Public Class PricingTests
             Assert.Equal("1.200", form.TextBox254.Text)
             Assert.Equal("0.305", form.TextBox113.Text)
             Assert.Equal("0.561", form.TextBox116.Text)
+            form.TextBox111.Text = "."
+            Assert.Equal("Number needed", Answering(Sub() Click(form.Button17)).Single().Caption)
+            Assert.Equal("0.561", form.TextBox116.Text)
 
             Click(form.Button10)
             For Each box In {form.TextBox114, form.TextBox117, form.TextBox254, form.TextBox253, form.TextBox256, form.TextBox255, form.TextBox113, form.TextBox116, form.TextBox115, form.TextBox118, form.TextBox112, form.TextBox111}
@@ -82,6 +85,10 @@ Public Class PricingTests
                 Assert.Equal("108.243", form.TextBox103.Text)
                 Assert.Equal("2.0%", form.TextBox109.Text)
             Next
+
+            form.TextBox72.Text = "."
+            Assert.Equal("Number needed", Answering(Sub() Click(form.Button11)).Single().Caption)
+            Assert.Equal("Number needed", Answering(Sub() Click(form.Button31)).Single().Caption)
 
             Click(form.Button35)
             For Each box In {form.TextBox251, form.TextBox73, form.TextBox105, form.TextBox102, form.TextBox104, form.TextBox103, form.TextBox110, form.TextBox107, form.TextBox108, form.TextBox109, form.TextBox72}

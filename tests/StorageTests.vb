@@ -15,6 +15,8 @@ Public Class StorageTests
             Assert.Equal("10.06 Nm3", form.TextBox262.Text)
             Assert.Equal("312.35 SCF", form.TextBox264.Text)
             Assert.Equal("8.22 Nm3", form.TextBox265.Text)
+            form.TextBox260.Text = "."
+            Assert.Equal("Number needed", Answering(Sub() Click(form.Button36)).Single().Caption)
 
             Click(form.Button37)
             Assert.Equal("", form.TextBox257.Text)
@@ -58,6 +60,9 @@ Public Class StorageTests
             Click(form.Button38)
             Assert.Equal("Functions Without Vent Losses", form.TextBox372.Text)
             Assert.Equal("1,003 SCF/day", form.TextBox369.Text)
+
+            form.TextBox362.Text = ""
+            Assert.Equal("Number needed", Answering(Sub() Click(form.Button38)).Single().Caption)
         End Using
     End Sub
 

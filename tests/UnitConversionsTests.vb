@@ -128,6 +128,8 @@ Public Class UnitConversionsTests
             Assert.Equal("6.000", form.TextBox472.Text)
             Assert.Equal("3.531", form.TextBox471.Text)
             Assert.Equal("211.860", form.TextBox470.Text)
+            form.TextBox476.Text = "."
+            Assert.Equal("Number needed", Answering(Sub() Click(form.Button63)).Single().Caption)
         End Using
     End Sub
 
