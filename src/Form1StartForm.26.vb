@@ -120,7 +120,7 @@ Partial Public Class Form1StartForm
             TextBox471.Text = Format(ft3m, "##,##0.000")
             TextBox470.Text = Format(ft3h, "##,##0.000")
         End If
-        If RadioButton126.Checked Then  'lps
+        If RadioButton126.Checked Then  'lph
             Lpm = Flow * (1 / 60.0)
             Lph = Lpm * 60.0
             m3m = Lph * (1 / 60.0) * 0.001
@@ -148,7 +148,7 @@ Partial Public Class Form1StartForm
             TextBox471.Text = Format(ft3m, "##,##0.000")
             TextBox470.Text = Format(ft3h, "##,##0.000")
         End If
-        If RadioButton130.Checked Then  'm3/s
+        If RadioButton130.Checked Then  'm3/h
             Lpm = Flow * 1000.0 * (1 / 60.0)
             Lph = Lpm * 60.0
             m3m = Lph * (1 / 60.0) * 0.001
@@ -179,7 +179,7 @@ Partial Public Class Form1StartForm
             TextBox471.Text = Format(ft3m, "##,##0.000")
             TextBox470.Text = Format(ft3h, "##,##0.000")
         End If
-        If RadioButton128.Checked Then  'ft3/s
+        If RadioButton128.Checked Then  'ft3/h
             Lpm = Flow * 28.317 * (1 / 60.0)
             Lph = Lpm * 60.0
             m3m = Lph * (1 / 60.0) * 0.001
