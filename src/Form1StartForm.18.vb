@@ -214,7 +214,7 @@ Partial Public Class Form1StartForm
     ''' Asks before quitting. Yes runs End, which stops the whole application at once. No sets
     ''' e.Cancel, so the form stays open.
     ''' </summary>
-    Private Sub Form1Main_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Form1StartForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim result As New DialogResult
 
         result = MessageBox.Show("Are you ready to Exit Industrial Gases Desktop 2008?", "Exit", _
