@@ -41,6 +41,9 @@ Public Class PlantTests
             Click(form.Button89)
             Assert.Equal("", form.TextBox528.Text)
             Assert.Equal("", form.TextBox529.Text)
+
+            form.TextBox529.Text = "."
+            Assert.Equal("Number needed", Answering(Sub() Click(form.Button90)).Single().Caption)
         End Using
     End Sub
 
@@ -54,6 +57,11 @@ Public Class PlantTests
             Assert.Equal("6.58 lbs", form.TextBox571.Text)
             Assert.Equal("5.68 lbs", form.TextBox574.Text)
             Click(form.Button91)
+            Assert.Equal("", form.TextBox574.Text)
+
+            form.TextBox570.Text = "100"
+            form.TextBox575.Text = "ten"
+            Assert.Equal("Please enter a Weight value to refrigerate", Answering(Sub() Click(form.Button92)).Single().Text)
             Assert.Equal("", form.TextBox574.Text)
         End Using
     End Sub
